@@ -1,0 +1,76 @@
+Imports System.Data.SqlClient
+Public Class Belonging
+
+    Private Sub Belonging_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.BelongingTableAdapter.Fill(Me.Database1DataSet.Belonging)
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+
+    End Sub
+
+   
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim comand As New SqlClient.SqlCommand
+        conn.Open()
+        comand.Connection = conn
+        'query insert
+        comand.CommandText = "INSERT INTO Belonging" & vbNewLine & _
+                " (idChapter, codeamval, type, model, mark, NoSeriyal)" & vbNewLine & _
+                " VALUES(@idChapter, @codeamval, @type, @model, @mark, @NoSeriyal)"
+        ' SelectedValue is the branch's idChapter, set as ValueMember. With no branches loaded it
+        ' is Nothing, and ToString throws.
+        comand.Parameters.AddWithValue("@idChapter", cmbShobe.SelectedValue.ToString)
+        comand.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
+        comand.Parameters.AddWithValue("@type", cmbtype.Text)
+        comand.Parameters.AddWithValue("@model", modelTextBox.Text)
+        comand.Parameters.AddWithValue("@mark", markTextBox.Text)
+        comand.Parameters.AddWithValue("@NoSeriyal", noSeriyalTextBox.Text)
+        Dim nn As Integer
+        nn = comand.ExecuteNonQuery()
+        If nn > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+        End If
+        conn.Close()
+        ' Both combo boxes keep their selection for the next entry.
+        noSeriyalTextBox.Text = ""
+        codeamvalTextBox.Text = ""
+        modelTextBox.Text = ""
+        markTextBox.Text = ""
+        ' The insert goes straight to the database and bypasses the dataset, so the grid shows the
+        ' new row only after this refill. ClearBeforeFill avoids duplicate rows.
+        Me.BelongingTableAdapter.Fill(Me.Database1DataSet.Belonging)
+    End Sub
+
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Grid edits stay in the dataset until this Update writes them to the database.
+        Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If dataGridView1.SelectedRows.Count = 0 Then
+            MessageBox.Show("شما باید یک ردیف انتخاب کنید")
+            Exit Sub
+        End If
+        Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim comand As New SqlClient.SqlCommand
+        conn.Open()
+        comand.Connection = conn
+        comand.CommandText = "DELETE FROM Belonging" & vbNewLine & _
+                " WHERE (idBelonging = @idBelonging ) "
+        ' Cells(0) is the idBelonging column only because it is added first in the designer, so
+        ' reordering the grid's columns changes which row is deleted.
+        comand.Parameters.AddWithValue("@idBelonging", dataGridView1.CurrentRow.Cells(0).Value)
+        Dim nn As Integer
+        nn = comand.ExecuteNonQuery()
+        If nn > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت حذف شد")
+        End If
+        conn.Close()
+        Me.BelongingTableAdapter.Fill(Me.Database1DataSet.Belonging)
+    End Sub
+
+End Class

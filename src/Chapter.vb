@@ -1,0 +1,72 @@
+Imports System.Data.SqlClient
+''' <summary>
+''' Branch form bound to the Chapter table. Inserts and deletes go through the shared SqlCommand,
+''' and grid edits go through the table adapter.
+''' </summary>
+Public Class Chapter
+
+    ''' <summary>
+    ''' One connection and one command serve every handler. Each handler opens and closes the
+    ''' connection, so it must be closed before the next click.
+    ''' </summary>
+    Dim connection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+    Dim command As New SqlCommand
+
+    Private Sub Chapter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+        Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        ' Delete runs only when a whole grid row is selected.
+        If dataGridView1.SelectedRows.Count = 0 Then
+            MessageBox.Show("شما باید یک ردیف انتخاب کنید")
+            Exit Sub
+
+        End If
+        connection.Open()
+        command.Connection = connection
+        command.CommandText = "DELETE FROM Chapter" & vbCrLf & " WHERE (idChapter = @idChapter ) "
+        ' The command is reused, so old parameters must be cleared or @idChapter would be added
+        ' twice.
+        command.Parameters.Clear()
+        ' Column 0 is bound to idChapter in the designer.
+        command.Parameters.AddWithValue("@idChapter", dataGridView1.CurrentRow.Cells(0).Value)
+        Dim rows As Integer = command.ExecuteNonQuery
+        If rows > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت حذف شد")
+        End If
+        connection.Close()
+        ' ClearBeforeFill is True, so refilling replaces the grid rows instead of appending.
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        connection.Open()
+        command.Connection = connection
+        command.CommandText = "INSERT INTO Chapter (idChapter,nameChapter)" & vbCrLf & " VALUES(@idChapter,@nameChapter)"
+        command.Parameters.Clear()
+        ' The code goes as text, and the server converts it to the column type.
+        command.Parameters.AddWithValue("@idChapter", Me.txtCode.Text)
+        command.Parameters.AddWithValue("@nameChapter", Me.nameChapterTextBox.Text)
+        Dim r As Integer = command.ExecuteNonQuery
+        If r > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+        End If
+        connection.Close()
+        ' Only the name box is cleared, and the code stays for the next entry.
+        Me.nameChapterTextBox.Text = ""
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+    End Sub
+
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Writes only the dataset rows changed since the last Fill.
+        Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
+    End Sub
+End Class

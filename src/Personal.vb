@@ -1,0 +1,70 @@
+Imports System.Data.SqlClient
+
+Public Class Personal
+
+    Private Sub Personal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' COUNT(idPersonal) + 1 is the next personnel number shown in IdPersonalTextBox, e.g. 5
+        ' employees show 6. Clear first, or Fill appends a row and the box keeps the stale first
+        ' one.
+        DsPersonal1.Clear()
+        sdaPersonal.Fill(DsPersonal1)
+        Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
+        Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+        Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        Dim sql As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim cmd As New SqlCommand
+        sql.Open()
+        cmd.Connection = sql
+        cmd.CommandText = "INSERT INTO Personal (idChapter, idTypeUser, name)" & vbCrLf & " VALUES (@idChapter,@idTypeUser,@name)"
+        ' Both combo lists need a selection. An empty list leaves SelectedValue Nothing, and
+        ' ToString throws.
+        cmd.Parameters.AddWithValue("@idChapter", cmbChapter.SelectedValue.ToString)
+        cmd.Parameters.AddWithValue("@idTypeUser", cmbtype.SelectedValue.ToString)
+        cmd.Parameters.AddWithValue("@name", nameTextBox.Text)
+        Dim rowsAffected As Integer = cmd.ExecuteNonQuery
+        If rowsAffected > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+        End If
+        sql.Close()
+        Me.nameTextBox.Text = ""
+        ' Reload so the grid and the next number include the new row.
+        Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
+        DsPersonal1.Clear()
+        sdaPersonal.Fill(DsPersonal1)
+    End Sub
+
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Writes changes made in the grid back to the Personal table.
+        Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If dataGridView1.SelectedRows.Count = 0 Then
+            MessageBox.Show("شما باید یک ردیف انتخاب کنید")
+            Exit Sub
+        End If
+        Dim sql As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim cmd As New SqlCommand
+        sql.Open()
+        cmd.Connection = sql
+        cmd.CommandText = "DELETE FROM Personal" & vbCrLf & " WHERE (idPersonal=@idPersonal ) "
+        ' Cells(0) is the idPersonal column, so reordering grid columns changes which value gets
+        ' deleted.
+        cmd.Parameters.AddWithValue("@idPersonal", dataGridView1.CurrentRow.Cells(0).Value)
+        Dim rowsAffected As Integer = cmd.ExecuteNonQuery
+        If rowsAffected > 0 Then
+            MessageBox.Show("اطلاعات با موفقیت حذف شد")
+        End If
+        sql.Close()
+        Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
+        DsPersonal1.Clear()
+        sdaPersonal.Fill(DsPersonal1)
+    End Sub
+End Class

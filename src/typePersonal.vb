@@ -1,0 +1,59 @@
+Imports System.Data.SqlClient
+Public Class typePersonal
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        Dim cnn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim cmd As New SqlClient.SqlCommand
+        cnn.Open()
+        cmd.Connection = cnn
+        cmd.CommandText = "INSERT INTO TypeUser (Comment)" + _
+        String.Concat(ControlChars.CrLf, " VALUES(@Comment)")
+        cmd.Parameters.AddWithValue("@Comment", commentTextBox.Text)
+        Dim B As Integer = cmd.ExecuteNonQuery()
+        ' B is the number of rows affected.
+        If (B > 0) Then
+            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+        End If
+        cnn.Close()
+        commentTextBox.Text = ""
+        ' The insert leaves idTypeUser to the database, so the table is refilled to show the new
+        ' row with its id. ClearBeforeFill keeps rows from doubling.
+        Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
+    End Sub
+
+    Private Sub typePersonal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
+
+    End Sub
+
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Writes every pending grid change in the TypeUser table back through the adapter.
+        Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If (dataGridView1.SelectedRows.Count = 0) Then
+            MessageBox.Show("شما باید یک ردیف انتخاب کنید")
+        Else
+            Dim cnn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+            Dim cmd As New SqlClient.SqlCommand
+            cnn.Open()
+            cmd.Connection = cnn
+            cmd.CommandText = "DELETE FROM TypeUser" + _
+            String.Concat(ControlChars.CrLf, " WHERE (idTypeUser=@idTypeUser ) ")
+            ' Cells(0) is the idTypeUser column, the first one in the grid. A new, unsaved row has
+            ' no id, so DBNull is sent; a NULL comparison matches nothing and no row is deleted.
+            cmd.Parameters.AddWithValue("@idTypeUser", If(dataGridView1.CurrentRow.Cells(0).Value, DBNull.Value))
+            Dim B As Integer = cmd.ExecuteNonQuery()
+            If (B > 0) Then
+                MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            End If
+            cnn.Close()
+            Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
+        End If
+    End Sub
+End Class
