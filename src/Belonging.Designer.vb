@@ -145,6 +145,7 @@ Partial Class Belonging
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdBelongingDataGridViewTextBoxColumn, Me.IdChapterDataGridViewTextBoxColumn, Me.CodeamvalDataGridViewTextBoxColumn, Me.TypeDataGridViewTextBoxColumn, Me.ModelDataGridViewTextBoxColumn, Me.MarkDataGridViewTextBoxColumn, Me.NoSeriyalDataGridViewTextBoxColumn})

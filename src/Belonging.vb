@@ -9,7 +9,7 @@ Public Class Belonging
 
    
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
         conn.Open()
         comand.Connection = conn
@@ -55,7 +55,7 @@ Public Class Belonging
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
             Exit Sub
         End If
-        Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
         conn.Open()
         comand.Connection = conn

@@ -359,6 +359,7 @@ Partial Class Case2
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdCaseDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.IdChapterDataGridViewTextBoxColumn, Me.IdRoomDataGridViewTextBoxColumn, Me.CodeAmvalDataGridViewTextBoxColumn, Me.MBDataGridViewTextBoxColumn, Me.CPUDataGridViewTextBoxColumn, Me.HDDDataGridViewTextBoxColumn, Me.RAMDataGridViewTextBoxColumn, Me.FDDDataGridViewTextBoxColumn, Me.VGADataGridViewTextBoxColumn, Me.MONITORDataGridViewTextBoxColumn, Me.POWERDataGridViewTextBoxColumn, Me.MOUSEDataGridViewTextBoxColumn, Me.SOUNDDataGridViewTextBoxColumn, Me.SPEAKERDataGridViewTextBoxColumn, Me.CDROMDataGridViewTextBoxColumn, Me.CDRWDataGridViewTextBoxColumn, Me.DVDROMDataGridViewTextBoxColumn, Me.DVDRWDataGridViewTextBoxColumn, Me.COMBODataGridViewTextBoxColumn, Me.GarrantyDataGridViewTextBoxColumn, Me.DateGarrantyDataGridViewTextBoxColumn, Me.OtherDataGridViewTextBoxColumn})

@@ -14,7 +14,7 @@ Public Class Case2
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim command As New SqlClient.SqlCommand
         conn.Open()
         command.Connection = conn
@@ -96,7 +96,7 @@ Public Class Case2
         If Me.dataGridView1.SelectedRows.Count = 0 Then
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
         Else
-            Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+            Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim command As New SqlClient.SqlCommand
             conn.Open()
             command.Connection = conn

@@ -9,7 +9,7 @@ Public Class Chapter
     ''' One connection and one command serve every handler. Each handler opens and closes the
     ''' connection, so it must be closed before the next click.
     ''' </summary>
-    Dim connection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+    Dim connection As New SqlConnection(My.Settings.Database1ConnectionString)
     Dim command As New SqlCommand
 
     Private Sub Chapter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -123,6 +123,7 @@ Partial Class Network
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdNetworkPowerDataGridViewTextBoxColumn, Me.IdChapterDataGridViewTextBoxColumn, Me.CodeamvalDataGridViewTextBoxColumn, Me.NoserialDataGridViewTextBoxColumn, Me.ModelDataGridViewTextBoxColumn, Me.TypeDastgahDataGridViewTextBoxColumn})

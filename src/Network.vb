@@ -20,7 +20,7 @@ Public Class Network
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Dim con As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
 
         Dim cmd As New SqlCommand
         con.Open()
@@ -50,7 +50,7 @@ Public Class Network
         If dataGridView1.SelectedRows.Count = 0 Then
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
         Else
-            Dim con As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+            Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlCommand
             con.Open()
             cmd.Connection = con

@@ -140,6 +140,7 @@ Partial Class Personal
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdPersonalDataGridViewTextBoxColumn, Me.IdChapterDataGridViewTextBoxColumn, Me.IdTypeUserDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn})
@@ -238,8 +239,7 @@ Partial Class Personal
         '
         'sqlConnection1
         '
-        Me.sqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.sqlConnection1.ConnectionString = Global.BimeVB.My.MySettings.Default.Database1ConnectionString
         Me.sqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'IdPersonalDataGridViewTextBoxColumn

@@ -18,7 +18,7 @@ Public Class Personal
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Dim sql As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
         sql.Open()
         cmd.Connection = sql
@@ -50,7 +50,7 @@ Public Class Personal
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
             Exit Sub
         End If
-        Dim sql As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
         sql.Open()
         cmd.Connection = sql

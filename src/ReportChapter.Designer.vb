@@ -71,8 +71,7 @@ Partial Class ReportChapter
         '
         'sqlConnection1
         '
-        Me.sqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated" & _
-            " Security=True;User Instance=True"
+        Me.sqlConnection1.ConnectionString = Global.BimeVB.My.MySettings.Default.Database1ConnectionString
         Me.sqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'sdaChapter

@@ -56,8 +56,7 @@ Partial Class ReportRoom
         '
         'sqlConnection1
         '
-        Me.sqlConnection1.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrate" & _
-            "d Security=True;User Instance=True"
+        Me.sqlConnection1.ConnectionString = Global.BimeVB.My.MySettings.Default.Database1ConnectionString
         Me.sqlConnection1.FireInfoMessageEventOnUserErrors = False
         '
         'sdaChapterRoom

@@ -102,6 +102,7 @@ Partial Class Room
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdRoomDataGridViewTextBoxColumn, Me.IdChapterDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn})

@@ -3,7 +3,7 @@ Public Class Room
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim Conn As New SqlConnection _
-        ("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        (My.Settings.Database1ConnectionString)
         Dim com As New SqlCommand
 
         Conn.Open()
@@ -50,7 +50,7 @@ Public Class Room
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
         Else
             Dim Conn As New SqlConnection _
-           ("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+           (My.Settings.Database1ConnectionString)
             Dim com As New SqlCommand
 
             Conn.Open()

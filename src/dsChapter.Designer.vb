@@ -641,11 +641,9 @@ Public Class dsChapter
             MyBase.Columns.Add(Me.columndateGarranty)
             Me.columnother = New Global.System.Data.DataColumn("other", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnother)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidChapter}, true))
             Me.columnidChapter.AutoIncrement = true
             Me.columnidChapter.AllowDBNull = false
             Me.columnidChapter.ReadOnly = true
-            Me.columnidChapter.Unique = true
             Me.columnnameChapter.MaxLength = 500
             Me.columnname.MaxLength = 2147483647
             Me.columncodeAmval.MaxLength = 2147483647

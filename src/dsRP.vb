@@ -24,8 +24,7 @@ Public Class dsRP
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
-        ' BeginInit and EndInit bracket the schema setup, so the table and its constraint are
-        ' finished together.
+        ' BeginInit and EndInit bracket the schema setup, so the table is finished before use.
         Me.BeginInit
         Me.InitClass
         ' One handler serves both collections. It rebinds the typed field when a table or relation
@@ -436,8 +435,8 @@ Public Class dsRP
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function FindByidChapter(ByVal idChapter As Integer) As ChapterRow
-            ' Find works only because Constraint1 makes idChapter the primary key. It returns
-            ' Nothing when no row has that id.
+            ' The table has no primary key, since a branch has a row for each of its
+            ' personnel, so Find throws MissingPrimaryKeyException.
             Return CType(Me.Rows.Find(New Object() {idChapter}),ChapterRow)
         End Function
         
@@ -478,14 +477,11 @@ Public Class dsRP
             MyBase.Columns.Add(Me.columnNP)
             Me.columnComment = New Global.System.Data.DataColumn("Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComment)
-            ' The final True makes idChapter the primary key, which FindByidChapter relies on.
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidChapter}, true))
             Me.columnidChapter.AutoIncrement = true
             Me.columnidChapter.AllowDBNull = false
             ' idChapter cannot be changed once the row has been added to the table, so the
             ' idChapter setter fails on such rows.
             Me.columnidChapter.ReadOnly = true
-            Me.columnidChapter.Unique = true
             ' The limits are counted in characters; longer strings are rejected on assignment.
             Me.columnnameChapter.MaxLength = 500
             Me.columnNP.MaxLength = 50

@@ -68,6 +68,7 @@ Partial Class typePersonal
         '
         'dataGridView1
         '
+        Me.dataGridView1.AllowUserToAddRows = False
         Me.dataGridView1.AutoGenerateColumns = False
         Me.dataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdTypeUserDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})

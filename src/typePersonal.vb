@@ -6,7 +6,7 @@ Public Class typePersonal
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Dim cnn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+        Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlClient.SqlCommand
         cnn.Open()
         cmd.Connection = cnn
@@ -39,7 +39,7 @@ Public Class typePersonal
         If (dataGridView1.SelectedRows.Count = 0) Then
             MessageBox.Show("شما باید یک ردیف انتخاب کنید")
         Else
-            Dim cnn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Database1.mdf;Integrated Security=True;User Instance=True")
+            Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlClient.SqlCommand
             cnn.Open()
             cmd.Connection = cnn
