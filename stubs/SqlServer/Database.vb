@@ -17,7 +17,7 @@ Public Class Database
             Using tx = conn.BeginTransaction()
                 For Each stmt In SplitStatements(Rewrite(IO.File.ReadAllText(schemaFile)))
                     Using cmd = conn.CreateCommand()
-                        cmd.CommandText = stmt
+                        cmd.CommandText = Strict(stmt)
                         cmd.ExecuteNonQuery()
                     End Using
                 Next
@@ -36,6 +36,13 @@ Public Class Database
         sql = Regex.Replace(sql, "\bSCOPE_IDENTITY\s*\(\s*\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
         Return Regex.Replace(sql, "\bINT\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)\s+NOT\s+NULL\s+PRIMARY\s+KEY",
                              "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
+    End Function
+
+    ' Makes a table of the schema STRICT, so that as in SQL Server a value that is not of a column's
+    ' type (a branch code that is no number, say) is refused.
+    Private Shared Function Strict(createTable As String) As String
+        Dim sql = Regex.Replace(createTable, "\bN?VARCHAR\s*\(\s*\d+\s*\)|\bNTEXT\b", "TEXT", RegexOptions.IgnoreCase).Trim()
+        Return If(sql.StartsWith("CREATE TABLE", StringComparison.OrdinalIgnoreCase), sql & " STRICT", sql)
     End Function
 
     ' Splits on ";" outside quotes and brackets; drops "--" comments and empty statements.
