@@ -22,9 +22,10 @@ Public Class MainWindowTests
         Using main = Open(Of BimeVB.Form1)()
             Dim menu = Find(Of MenuStrip)(main, "MenuStrip1")
             For i = 0 To items.GetLength(0) - 1
-                Dim top = menu.Items.Cast(Of ToolStripMenuItem)().Single(Function(m) m.Text = items(i, 0))
-                Dim item = top.DropDownItems.Cast(Of ToolStripItem)().Single(Function(m) m.Text = items(i, 1))
-                Assert.Equal({items(i, 2)}, Answer(Sub() item.PerformClick()))
+                Dim row = i
+                Dim top = menu.Items.Cast(Of ToolStripMenuItem)().Single(Function(m) m.Text = items(row, 0))
+                Dim item = top.DropDownItems.Cast(Of ToolStripItem)().Single(Function(m) m.Text = items(row, 1))
+                Assert.Equal({items(row, 2)}, Answer(Sub() item.PerformClick()))
             Next
         End Using
     End Sub
