@@ -24,13 +24,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
-        ''' <summary>The DataSet or DataTable last given to SetDataSource, or Nothing.</summary>
-        Public ReadOnly Property DataSource As Object
-            Get
-                Return _dataSource
-            End Get
-        End Property
-
         ''' <summary>Sets the report's data: a DataSet (its first table is shown) or a DataTable.</summary>
         Public Sub SetDataSource(dataSet As Object)
             _dataSource = dataSet
