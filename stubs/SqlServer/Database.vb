@@ -90,7 +90,7 @@ Public Class Database
                     RunStatement(stmts(i), params, w, If(isRpc, TokenWriter.DoneInProc, TokenWriter.DoneBatch),
                                  isRpc OrElse i < stmts.Count - 1)
                 Catch ex As Exception
-                    w.ErrorToken(ErrorNumber(ex), ex.Message)
+                    w.ErrorToken(50000, ex.Message)
                     failed = True
                     Exit For
                 End Try
@@ -104,13 +104,6 @@ Public Class Database
             w.Done(TokenWriter.DoneBatch, status, 0, 0)
         End If
     End Sub
-
-    Private Shared Function ErrorNumber(ex As Exception) As Integer
-        Dim se = TryCast(ex, SqliteException)
-        ' SQLITE_CONSTRAINT_PRIMARYKEY / SQLITE_CONSTRAINT_UNIQUE -> SQL Server's 2627
-        If se IsNot Nothing AndAlso (se.SqliteExtendedErrorCode = 1555 OrElse se.SqliteExtendedErrorCode = 2067) Then Return 2627
-        Return 50000
-    End Function
 
     Private Sub RunStatement(sql As String, params As List(Of KeyValuePair(Of String, Object)), w As TokenWriter,
                              doneToken As Byte, more As Boolean)
@@ -169,7 +162,7 @@ Public Class Database
 
     ' Picks a column's TDS type from its values (converting them in place where needed).
     Private Shared Function DecideKind(rows As List(Of Object()), c As Integer, declared As String) As ColKind
-        Dim hasInt = False, bigInt = False, hasReal = False, hasText = False, hasBlob = False
+        Dim hasInt = False, bigInt = False, hasReal = False, hasText = False
         For Each row In rows
             Dim v = row(c)
             If TypeOf v Is Long Then
@@ -179,23 +172,15 @@ Public Class Database
                 hasReal = True
             ElseIf TypeOf v Is String Then
                 hasText = True
-            ElseIf TypeOf v Is Byte() Then
-                hasBlob = True
             End If
         Next
-        Dim isBlob = hasBlob AndAlso Not (hasInt OrElse hasReal OrElse hasText)
-        If hasText OrElse (hasBlob AndAlso Not isBlob) Then
+        If hasText Then
             Dim isMax = False
             For Each row In rows
-                If TypeOf row(c) Is Byte() Then row(c) = Encoding.UTF8.GetString(CType(row(c), Byte()))
                 If Not TypeOf row(c) Is DBNull Then row(c) = Convert.ToString(row(c), CultureInfo.InvariantCulture)
                 isMax = isMax OrElse (TypeOf row(c) Is String AndAlso CStr(row(c)).Length > 4000)
             Next
             Return If(isMax, ColKind.NVarMax, ColKind.NVar)
-        End If
-        If isBlob Then
-            Return If(rows.Exists(Function(row) TypeOf row(c) Is Byte() AndAlso CType(row(c), Byte()).Length > 8000),
-                      ColKind.BinMax, ColKind.Bin)
         End If
         If hasReal Then Return ColKind.Float8
         If hasInt Then Return If(bigInt, ColKind.Int8, ColKind.Int4)

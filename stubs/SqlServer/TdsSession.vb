@@ -1,5 +1,5 @@
 ' SQL Server stand-in for BimeVB: one client connection; reads TDS packets (PRELOGIN, LOGIN7,
-' SQL batch, RPC sp_executesql, attention) and sends the answers (test stand-in, not a real server).
+' SQL batch, RPC sp_executesql) and sends the answers (test stand-in, not a real server).
 Imports System.IO
 Imports System.Net.Sockets
 Imports System.Text
@@ -103,8 +103,6 @@ Public Class TdsSession
                 Dim text As String = Nothing
                 Dim params = ReadRpc(data, text)
                 db.Execute(text, params, w, True)
-            Case &H6 ' attention
-                w.Done(TokenWriter.DoneBatch, TokenWriter.DONE_ATTN, 0, 0)
             Case Else
                 Throw New NotSupportedException("TDS packet type 0x" & type.ToString("X2") & " is not supported")
         End Select
@@ -155,29 +153,18 @@ Public Class TdsSession
     Private Shared Function ReadValue(r As BinaryReader) As Object
         Dim type = r.ReadByte()
         Select Case type
-            Case &H26, &H68, &H6D ' INTN, BITN, FLTN
+            Case &H26 ' INTN
                 r.ReadByte()
                 Dim len = r.ReadByte()
                 If len = 0 Then Return DBNull.Value
                 Dim b = r.ReadBytes(len)
-                If type = &H68 Then Return b(0) <> 0
-                If type = &H6D Then Return If(len = 4, CDbl(BitConverter.ToSingle(b, 0)), BitConverter.ToDouble(b, 0))
                 Select Case len
                     Case 1 : Return CInt(b(0))
                     Case 2 : Return CInt(BitConverter.ToInt16(b, 0))
                     Case 4 : Return BitConverter.ToInt32(b, 0)
                     Case Else : Return BitConverter.ToInt64(b, 0)
                 End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN (bound as a double)
-                r.ReadBytes(2)
-                Dim scale = r.ReadByte()
-                Dim len = r.ReadByte()
-                If len = 0 Then Return DBNull.Value
-                Dim positive = r.ReadByte() = 1
-                Dim m = r.ReadBytes(len - 1)
-                Array.Resize(m, 16)
-                Return CDbl(New Decimal(BitConverter.ToInt32(m, 0), BitConverter.ToInt32(m, 4), BitConverter.ToInt32(m, 8), Not positive, scale))
-            Case &HE7, &HA7 ' NVARCHAR, VARCHAR (PLP when max length is 0xFFFF)
+            Case &HE7 ' NVARCHAR (PLP when max length is 0xFFFF)
                 Dim maxLength = r.ReadUInt16()
                 r.ReadBytes(5)                           ' collation
                 Dim bytes As Byte()
@@ -187,12 +174,12 @@ Public Class TdsSession
                     Dim len = r.ReadUInt16()
                     bytes = If(len = &HFFFF, Nothing, r.ReadBytes(len))
                 End If
-                Return Decode(type, bytes)
-            Case &H63, &H23 ' NTEXT, TEXT
+                Return Decode(bytes)
+            Case &H63 ' NTEXT
                 r.ReadInt32()
                 r.ReadBytes(5)                           ' collation
                 Dim len = r.ReadInt32()
-                Return Decode(type, If(len = -1, Nothing, r.ReadBytes(len)))
+                Return Decode(If(len = -1, Nothing, r.ReadBytes(len)))
             Case Else
                 Throw New NotSupportedException("parameter type 0x" & type.ToString("X2") & " is not supported")
         End Select
@@ -208,9 +195,8 @@ Public Class TdsSession
         Loop
     End Function
 
-    Private Shared Function Decode(type As Byte, bytes As Byte()) As Object
+    Private Shared Function Decode(bytes As Byte()) As Object
         If bytes Is Nothing Then Return DBNull.Value
-        If type = &HE7 OrElse type = &H63 Then Return Encoding.Unicode.GetString(bytes)
-        Return Encoding.Latin1.GetString(bytes)
+        Return Encoding.Unicode.GetString(bytes)
     End Function
 End Class

@@ -9,8 +9,6 @@ Public Enum ColKind
     Float8    ' FLTN(8), float
     NVar      ' NVARCHAR(4000)
     NVarMax   ' NVARCHAR(max), PLP
-    Bin       ' VARBINARY(8000)
-    BinMax    ' VARBINARY(max), PLP
 End Enum
 
 Public Class TokenWriter
@@ -20,7 +18,6 @@ Public Class TokenWriter
     Public Const DONE_MORE As Integer = &H1
     Public Const DONE_ERROR As Integer = &H2
     Public Const DONE_COUNT As Integer = &H10
-    Public Const DONE_ATTN As Integer = &H20
 
     ' Latin1_General_CI_AS style collation (LCID 0x0409, sort id 52 = code page 1252).
     Public Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
@@ -117,19 +114,16 @@ Public Class TokenWriter
                 Case ColKind.Float8
                     bw.Write(CByte(&H6D))
                     bw.Write(CByte(8))
-                Case ColKind.NVar, ColKind.NVarMax
+                Case Else
                     bw.Write(CByte(&HE7))
                     bw.Write(CUShort(If(kinds(i) = ColKind.NVar, 8000, &HFFFF)))
                     bw.Write(Collation)
-                Case Else
-                    bw.Write(CByte(&HA5))
-                    bw.Write(CUShort(If(kinds(i) = ColKind.Bin, 8000, &HFFFF)))
             End Select
             BVarChar(names(i))
         Next
     End Sub
 
-    ' Values must already be of the column's kind: Long, Double, String, Byte() or DBNull.
+    ' Values must already be of the column's kind: Long, Double, String or DBNull.
     Public Sub Row(values As Object(), kinds As ColKind())
         bw.Write(CByte(&HD1))
         For i = 0 To values.Length - 1
@@ -147,8 +141,8 @@ Public Class TokenWriter
                     If Not isNull Then bw.Write(CDbl(v))
                 Case Else
                     Dim bytes As Byte() = Nothing
-                    If Not isNull Then bytes = If(TypeOf v Is String, Encoding.Unicode.GetBytes(CStr(v)), CType(v, Byte()))
-                    If kinds(i) = ColKind.NVar OrElse kinds(i) = ColKind.Bin Then
+                    If Not isNull Then bytes = Encoding.Unicode.GetBytes(CStr(v))
+                    If kinds(i) = ColKind.NVar Then
                         If isNull Then bw.Write(UShort.MaxValue) Else bw.Write(CUShort(bytes.Length)) : bw.Write(bytes)
                     ElseIf isNull Then
                         bw.Write(ULong.MaxValue)              ' PLP NULL
