@@ -4,6 +4,7 @@ Public Class Belonging
     Private Sub Belonging_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BelongingTableAdapter.Fill(Me.Database1DataSet.Belonging)
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+        cmbShobe.SelectedIndex = ChapterBindingSource.Position
 
     End Sub
 
@@ -43,6 +44,7 @@ Public Class Belonging
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Grid edits stay in the dataset until this Update writes them to the database.
+        Me.BelongingBindingSource.EndEdit()
         Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
     End Sub
 
@@ -63,7 +65,7 @@ Public Class Belonging
                 " WHERE (idBelonging = @idBelonging ) "
         ' Cells(0) is the idBelonging column only because it is added first in the designer, so
         ' reordering the grid's columns changes which row is deleted.
-        comand.Parameters.AddWithValue("@idBelonging", dataGridView1.CurrentRow.Cells(0).Value)
+        comand.Parameters.AddWithValue("@idBelonging", dataGridView1.SelectedRows(0).Cells(0).Value)
         Dim nn As Integer
         nn = comand.ExecuteNonQuery()
         If nn > 0 Then

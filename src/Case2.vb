@@ -6,6 +6,8 @@ Public Class Case2
         ' The typed DataSet exposes the Case table as _Case because Case is a Visual Basic
         ' keyword.
         Me.CaseTableAdapter.Fill(Me.Database1DataSet._Case)
+        cmbChapter.SelectedIndex = ChapterBindingSource.Position
+        cmbRoom.SelectedIndex = RoomBindingSource.Position
 
     End Sub
 
@@ -89,6 +91,7 @@ Public Class Case2
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Update sends the grid's added, changed and deleted rows to the database, using each
         ' row's RowState.
+        Me.CaseBindingSource.EndEdit()
         Me.CaseTableAdapter.Update(Me.Database1DataSet._Case)
     End Sub
 
@@ -104,7 +107,7 @@ Public Class Case2
                                   " WHERE (idCase =@idCase ) "
             ' Cells(0) is the idCase column, because it is first in the grid's column list.
             ' Reordering the columns would change which value is used.
-            command.Parameters.AddWithValue("@idCase", Me.dataGridView1.CurrentRow.Cells(0).Value)
+            command.Parameters.AddWithValue("@idCase", Me.dataGridView1.SelectedRows(0).Cells(0).Value)
             Dim counter As Integer = command.ExecuteNonQuery()
             If counter > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")

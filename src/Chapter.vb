@@ -33,7 +33,7 @@ Public Class Chapter
         ' twice.
         command.Parameters.Clear()
         ' Column 0 is bound to idChapter in the designer.
-        command.Parameters.AddWithValue("@idChapter", dataGridView1.CurrentRow.Cells(0).Value)
+        command.Parameters.AddWithValue("@idChapter", dataGridView1.SelectedRows(0).Cells(0).Value)
         Dim rows As Integer = command.ExecuteNonQuery
         If rows > 0 Then
             MessageBox.Show("اطلاعات با موفقیت حذف شد")
@@ -67,6 +67,7 @@ Public Class Chapter
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Writes only the dataset rows changed since the last Fill.
+        Me.ChapterBindingSource.EndEdit()
         Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
     End Sub
 End Class

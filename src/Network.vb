@@ -6,6 +6,7 @@ Public Class Network
     Private Sub Network_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.NetworkPowerTableAdapter.Fill(Me.Database1DataSet.NetworkPower)
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
+        cmbChapter.SelectedIndex = ChapterBindingSource.Position
 
     End Sub
 
@@ -16,6 +17,7 @@ Public Class Network
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Writes rows added, changed or deleted in the grid since the last Fill back to the
         ' database.
+        Me.NetworkPowerBindingSource.EndEdit()
         Me.NetworkPowerTableAdapter.Update(Database1DataSet.NetworkPower)
     End Sub
 
@@ -56,8 +58,8 @@ Public Class Network
             cmd.Connection = con
             cmd.CommandText = ("DELETE FROM NetworkPower" & vbCrLf & " WHERE (idNetworkPower=@idNetworkPower ) ")
             ' Cells(0) must stay the idNetworkPower column, first in the grid; the deleted row is
-            ' the current row, read from that cell.
-            cmd.Parameters.AddWithValue("@idNetworkPower", dataGridView1.CurrentRow.Cells(0).Value)
+            ' the selected row, read from that cell.
+            cmd.Parameters.AddWithValue("@idNetworkPower", dataGridView1.SelectedRows(0).Cells(0).Value)
             Dim result As Integer = cmd.ExecuteNonQuery()
             If result > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")

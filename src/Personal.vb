@@ -11,6 +11,8 @@ Public Class Personal
         Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
         Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
+        cmbChapter.SelectedIndex = ChapterBindingSource.Position
+        cmbtype.SelectedIndex = TypeUserBindingSource.Position
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -42,6 +44,7 @@ Public Class Personal
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Writes changes made in the grid back to the Personal table.
+        Me.PersonalBindingSource.EndEdit()
         Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
     End Sub
 
@@ -57,7 +60,7 @@ Public Class Personal
         cmd.CommandText = "DELETE FROM Personal" & vbCrLf & " WHERE (idPersonal=@idPersonal ) "
         ' Cells(0) is the idPersonal column, so reordering grid columns changes which value gets
         ' deleted.
-        cmd.Parameters.AddWithValue("@idPersonal", dataGridView1.CurrentRow.Cells(0).Value)
+        cmd.Parameters.AddWithValue("@idPersonal", dataGridView1.SelectedRows(0).Cells(0).Value)
         Dim rowsAffected As Integer = cmd.ExecuteNonQuery
         If rowsAffected > 0 Then
             MessageBox.Show("اطلاعات با موفقیت حذف شد")

@@ -32,11 +32,13 @@ Public Class Room
     Private Sub Room_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
         Me.RoomTableAdapter.Fill(Me.Database1DataSet.Room)
+        cmbChapter.SelectedIndex = ChapterBindingSource.Position
 
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' This writes all pending grid edits to the Room table in one call.
+        Me.RoomBindingSource.EndEdit()
         Me.RoomTableAdapter.Update(Me.Database1DataSet.Room)
     End Sub
 
@@ -59,7 +61,7 @@ Public Class Room
             vbCrLf & " WHERE (idRoom=@idRoom ) "
             ' The id comes from the first grid cell, the read-only idRoom column, so reordering
             ' the grid columns changes which row gets deleted.
-            com.Parameters.AddWithValue("@idRoom", dataGridView1.CurrentRow.Cells(0).Value)
+            com.Parameters.AddWithValue("@idRoom", dataGridView1.SelectedRows(0).Cells(0).Value)
 
             Dim result As Integer = com.ExecuteNonQuery()
 

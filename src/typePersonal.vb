@@ -32,6 +32,7 @@ Public Class typePersonal
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Writes every pending grid change in the TypeUser table back through the adapter.
+        Me.TypeUserBindingSource.EndEdit()
         Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
     End Sub
 
@@ -47,7 +48,7 @@ Public Class typePersonal
             String.Concat(ControlChars.CrLf, " WHERE (idTypeUser=@idTypeUser ) ")
             ' Cells(0) is the idTypeUser column, the first one in the grid. A new, unsaved row has
             ' no id, so DBNull is sent; a NULL comparison matches nothing and no row is deleted.
-            cmd.Parameters.AddWithValue("@idTypeUser", If(dataGridView1.CurrentRow.Cells(0).Value, DBNull.Value))
+            cmd.Parameters.AddWithValue("@idTypeUser", If(dataGridView1.SelectedRows(0).Cells(0).Value, DBNull.Value))
             Dim B As Integer = cmd.ExecuteNonQuery()
             If (B > 0) Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")

@@ -21,25 +21,28 @@ Public Class FormTests
     End Function
 
     ''' <summary>
-    ''' With two rows in the grid: edits a cell of the first and writes it back, deletes the
-    ''' second, then tries a delete with no row selected.
+    ''' With two rows in the grid: deletes the second, selected by its row header while the first
+    ''' stays current; edits a cell of the one left as a user does and writes it back; then tries
+    ''' a delete with no row selected.
     ''' </summary>
-    Private Sub EditAndDelete(form As Form, table As String, column As String, value As String)
+    Private Sub DeleteAndEdit(form As Form, table As String, column As String, value As String)
         Dim grid = Find(Of DataGridView)(form, "dataGridView1")
         Dim key = grid.Columns(0).DataPropertyName
         Dim edited = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column).Index
         Assert.Equal(2, Rows(grid).Count)
         grid.CurrentCell = grid.Rows(0).Cells(edited)
-        grid.Rows(0).Cells(edited).Value = value
-        grid.CurrentCell = grid.Rows(1).Cells(edited)
-        Assert.Empty(Click(form, "btnEdit"))
-        Assert.Equal(1, Count(table, column, value))
-
+        Dim kept = grid.Rows(0).Cells(0).Value
         Dim gone = grid.Rows(1).Cells(0).Value
+        grid.ClearSelection()
         grid.Rows(1).Selected = True
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
         Assert.Equal(0, Count(table, key, gone))
+        Assert.Equal(1, Count(table, key, kept))
         Assert.Equal(1, Rows(grid).Count)
+
+        Type(grid, grid.Rows(0).Cells(edited), value)
+        Assert.Empty(Click(form, "btnEdit"))
+        Assert.Equal(1, Count(table, column, value))
 
         grid.ClearSelection()
         Assert.Equal({NoRow}, Click(form, "btnDelete"))
@@ -55,7 +58,7 @@ Public Class FormTests
             Find(Of TextBox)(form, "nameChapterTextBox").Text = "شعبه جنوب"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Assert.Equal(1, Count("Chapter", "nameChapter", "شعبه جنوب"))
-            EditAndDelete(form, "Chapter", "nameChapter", "شعبه غرب")
+            DeleteAndEdit(form, "Chapter", "nameChapter", "شعبه غرب")
         End Using
     End Sub
 
@@ -63,7 +66,6 @@ Public Class FormTests
     Public Sub BelongingSavesEditsAndDeletesPrintersAndScanners()
         db.Sql("INSERT INTO Belonging (idChapter, codeamval) VALUES (@p0, @p1)", 7, "B-1")
         Using form = Open(Of BimeVB.Belonging)()
-            Find(Of ComboBox)(form, "cmbShobe").SelectedValue = 9
             Find(Of ComboBox)(form, "cmbtype").SelectedIndex = 1
             Find(Of TextBox)(form, "codeamvalTextBox").Text = "B-2"
             Find(Of TextBox)(form, "modelTextBox").Text = "ScanJet"
@@ -71,20 +73,19 @@ Public Class FormTests
             Find(Of TextBox)(form, "noSeriyalTextBox").Text = "S-55"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Dim row = db.Sql("SELECT idChapter, type, model, mark, NoSeriyal FROM Belonging WHERE codeamval = @p0", "B-2").Rows(0)
-            Assert.Equal({"9", "اسکنر", "ScanJet", "HP", "S-55"}, row.ItemArray.Select(Function(v) v.ToString()))
-            EditAndDelete(form, "Belonging", "model", "LaserJet")
+            Assert.Equal({"7", "اسکنر", "ScanJet", "HP", "S-55"}, row.ItemArray.Select(Function(v) v.ToString()))
+            DeleteAndEdit(form, "Belonging", "model", "LaserJet")
         End Using
     End Sub
 
     <Fact>
     Public Sub RoomSavesEditsAndDeletesOffices()
-        db.Sql("INSERT INTO Room (idChapter, name) VALUES (@p0, @p1)", 7, "اداره فنی")
+        db.Sql("INSERT INTO Room (idChapter, name) VALUES (@p0, @p1)", 9, "اداره فنی")
         Using form = Open(Of BimeVB.Room)()
-            Find(Of ComboBox)(form, "cmbChapter").SelectedValue = 9
             Find(Of TextBox)(form, "nameTextBox").Text = "اداره مالی"
             Assert.Equal({Saved}, Click(form, "btnsave"))
-            Assert.Equal(1, Count("Room", "idChapter", 9))
-            EditAndDelete(form, "Room", "name", "اداره اداری")
+            Assert.Equal(1, Count("Room", "idChapter", 7))
+            DeleteAndEdit(form, "Room", "name", "اداره اداری")
         End Using
     End Sub
 
@@ -92,15 +93,14 @@ Public Class FormTests
     Public Sub NetworkSavesEditsAndDeletesEquipment()
         db.Sql("INSERT INTO NetworkPower (idChapter, codeamval) VALUES (@p0, @p1)", 7, "N-1")
         Using form = Open(Of BimeVB.Network)()
-            Find(Of ComboBox)(form, "cmbChapter").SelectedValue = 9
             Find(Of TextBox)(form, "codeamvalTextBox").Text = "N-2"
             Find(Of TextBox)(form, "noserialTextBox").Text = "S-1"
             Find(Of TextBox)(form, "modelTextBox").Text = "Smart-UPS"
             Find(Of TextBox)(form, "typeDastgahTextBox").Text = "UPS"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Dim row = db.Sql("SELECT idChapter, Noserial, model, typeDastgah FROM NetworkPower WHERE codeamval = @p0", "N-2").Rows(0)
-            Assert.Equal({"9", "S-1", "Smart-UPS", "UPS"}, row.ItemArray.Select(Function(v) v.ToString()))
-            EditAndDelete(form, "NetworkPower", "model", "Catalyst")
+            Assert.Equal({"7", "S-1", "Smart-UPS", "UPS"}, row.ItemArray.Select(Function(v) v.ToString()))
+            DeleteAndEdit(form, "NetworkPower", "model", "Catalyst")
         End Using
     End Sub
 
@@ -110,17 +110,15 @@ Public Class FormTests
         db.Sql("INSERT INTO [Case] (name, idChapter) VALUES (@p0, @p1)", "PC-1", 7)
         Dim room = db.Sql("SELECT idRoom FROM Room").Rows(0)(0)
         Using form = Open(Of BimeVB.Case2)()
-            Find(Of ComboBox)(form, "cmbChapter").SelectedValue = 9
-            Find(Of ComboBox)(form, "cmbRoom").SelectedValue = room
             Find(Of TextBox)(form, "nameTextBox").Text = "PC-2"
             Find(Of TextBox)(form, "cPUTextBox").Text = "Core i5"
             Find(Of TextBox)(form, "rAMTextBox").Text = "4GB"
             Find(Of TextBox)(form, "otherTextBox").Text = "یادداشت"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Dim row = db.Sql("SELECT idChapter, idRoom, CPU, RAM, other FROM [Case] WHERE name = @p0", "PC-2").Rows(0)
-            Assert.Equal({"9", room.ToString(), "Core i5", "4GB", "یادداشت"}, row.ItemArray.Select(Function(v) v.ToString()))
+            Assert.Equal({"7", room.ToString(), "Core i5", "4GB", "یادداشت"}, row.ItemArray.Select(Function(v) v.ToString()))
             Assert.Equal("", Find(Of TextBox)(form, "cPUTextBox").Text)
-            EditAndDelete(form, "[Case]", "CPU", "Core i7")
+            DeleteAndEdit(form, "[Case]", "CPU", "Core i7")
         End Using
     End Sub
 
@@ -131,7 +129,7 @@ Public Class FormTests
             Find(Of TextBox)(form, "commentTextBox").Text = "مدیر شبکه"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Assert.Equal(1, Count("TypeUser", "Comment", "مدیر شبکه"))
-            EditAndDelete(form, "TypeUser", "Comment", "کاربر ارشد")
+            DeleteAndEdit(form, "TypeUser", "Comment", "کاربر ارشد")
         End Using
     End Sub
 
@@ -143,14 +141,12 @@ Public Class FormTests
         Using form = Open(Of BimeVB.Personal)()
             Dim number = Find(Of TextBox)(form, "IdPersonalTextBox")
             Assert.Equal("2", number.Text)
-            Find(Of ComboBox)(form, "cmbChapter").SelectedValue = 9
-            Find(Of ComboBox)(form, "cmbtype").SelectedValue = type
             Find(Of TextBox)(form, "nameTextBox").Text = "مریم"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Dim row = db.Sql("SELECT idChapter, idTypeUser FROM Personal WHERE name = @p0", "مریم").Rows(0)
-            Assert.Equal({"9", type.ToString()}, row.ItemArray.Select(Function(v) v.ToString()))
+            Assert.Equal({"7", type.ToString()}, row.ItemArray.Select(Function(v) v.ToString()))
             Assert.Equal("3", number.Text)
-            EditAndDelete(form, "Personal", "name", "رضا")
+            DeleteAndEdit(form, "Personal", "name", "رضا")
             Assert.Equal("2", number.Text)
         End Using
     End Sub

@@ -46,6 +46,17 @@ Public Module Screen
         Return Answer(Sub() Find(Of Button)(form, button).PerformClick())
     End Function
 
+    ''' <summary>
+    ''' Edits a grid cell as a user does: types the text into the cell's editor and ends the edit
+    ''' with Enter, as the key arrives from the message loop.
+    ''' </summary>
+    Public Sub Type(grid As DataGridView, cell As DataGridViewCell, text As String)
+        grid.CurrentCell = cell
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EditingControl.PreProcessMessage(Message.Create(grid.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+    End Sub
+
     ''' <summary>The rows of a grid, each as its cells' values joined by "|".</summary>
     Public Function Rows(grid As DataGridView) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
