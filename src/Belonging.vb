@@ -12,26 +12,32 @@ Public Class Belonging
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.BelongingBindingSource.EndEdit()
+        Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
         conn.Open()
-        comand.Connection = conn
-        'query insert
-        comand.CommandText = "INSERT INTO Belonging" & vbNewLine & _
-                " (idChapter, codeamval, type, model, mark, NoSeriyal)" & vbNewLine & _
-                " VALUES(@idChapter, @codeamval, @type, @model, @mark, @NoSeriyal)"
-        ' SelectedValue is the branch's idChapter, set as ValueMember. With no branches loaded it
-        ' is Nothing, and ToString throws.
-        comand.Parameters.AddWithValue("@idChapter", cmbShobe.SelectedValue.ToString)
-        comand.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
-        comand.Parameters.AddWithValue("@type", cmbtype.Text)
-        comand.Parameters.AddWithValue("@model", modelTextBox.Text)
-        comand.Parameters.AddWithValue("@mark", markTextBox.Text)
-        comand.Parameters.AddWithValue("@NoSeriyal", noSeriyalTextBox.Text)
-        Dim nn As Integer
-        nn = comand.ExecuteNonQuery()
-        If nn > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
-        conn.Close()
+        Try
+            comand.Connection = conn
+            'query insert
+            comand.CommandText = "INSERT INTO Belonging" & vbNewLine & _
+                    " (idChapter, codeamval, type, model, mark, NoSeriyal)" & vbNewLine & _
+                    " VALUES(@idChapter, @codeamval, @type, @model, @mark, @NoSeriyal)"
+            ' SelectedValue is the branch's idChapter, set as ValueMember. With no branches loaded it
+            ' is Nothing, and the row is stored with no branch.
+            comand.Parameters.AddWithValue("@idChapter", If(cmbShobe.SelectedValue, DBNull.Value))
+            comand.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
+            comand.Parameters.AddWithValue("@type", cmbtype.Text)
+            comand.Parameters.AddWithValue("@model", modelTextBox.Text)
+            comand.Parameters.AddWithValue("@mark", markTextBox.Text)
+            comand.Parameters.AddWithValue("@NoSeriyal", noSeriyalTextBox.Text)
+            Dim nn As Integer
+            nn = comand.ExecuteNonQuery()
+            If nn > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
+        Finally
+            conn.Close()
+        End Try
         ' Both combo boxes keep their selection for the next entry.
         noSeriyalTextBox.Text = ""
         codeamvalTextBox.Text = ""
@@ -59,19 +65,27 @@ Public Class Belonging
         End If
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
+        Me.BelongingBindingSource.EndEdit()
+        Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
         conn.Open()
-        comand.Connection = conn
-        comand.CommandText = "DELETE FROM Belonging" & vbNewLine & _
-                " WHERE (idBelonging = @idBelonging ) "
-        ' Cells(0) is the idBelonging column only because it is added first in the designer, so
-        ' reordering the grid's columns changes which row is deleted.
-        comand.Parameters.AddWithValue("@idBelonging", dataGridView1.SelectedRows(0).Cells(0).Value)
-        Dim nn As Integer
-        nn = comand.ExecuteNonQuery()
-        If nn > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت حذف شد")
-        End If
-        conn.Close()
+        Try
+            comand.Connection = conn
+            comand.CommandText = "DELETE FROM Belonging" & vbNewLine & _
+                    " WHERE (idBelonging = @idBelonging ) "
+            ' Cells(0) is the idBelonging column only because it is added first in the designer, so
+            ' reordering the grid's columns changes which row is deleted.
+            Dim nn As Integer
+            For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                comand.Parameters.Clear()
+                comand.Parameters.AddWithValue("@idBelonging", row.Cells(0).Value)
+                nn += comand.ExecuteNonQuery()
+            Next
+            If nn > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            End If
+        Finally
+            conn.Close()
+        End Try
         Me.BelongingTableAdapter.Fill(Me.Database1DataSet.Belonging)
     End Sub
 

@@ -6,8 +6,8 @@ Imports System.Data.SqlClient
 Public Class Chapter
 
     ''' <summary>
-    ''' One connection and one command serve every handler. Each handler opens and closes the
-    ''' connection, so it must be closed before the next click.
+    ''' One connection and one command serve every handler. Each handler opens the connection and
+    ''' closes it in a Finally, so it is closed before the next click even when the command fails.
     ''' </summary>
     Dim connection As New SqlConnection(My.Settings.Database1ConnectionString)
     Dim command As New SqlCommand
@@ -26,19 +26,28 @@ Public Class Chapter
             Exit Sub
 
         End If
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.ChapterBindingSource.EndEdit()
+        Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
         connection.Open()
-        command.Connection = connection
-        command.CommandText = "DELETE FROM Chapter" & vbCrLf & " WHERE (idChapter = @idChapter ) "
-        ' The command is reused, so old parameters must be cleared or @idChapter would be added
-        ' twice.
-        command.Parameters.Clear()
-        ' Column 0 is bound to idChapter in the designer.
-        command.Parameters.AddWithValue("@idChapter", dataGridView1.SelectedRows(0).Cells(0).Value)
-        Dim rows As Integer = command.ExecuteNonQuery
-        If rows > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت حذف شد")
-        End If
-        connection.Close()
+        Try
+            command.Connection = connection
+            command.CommandText = "DELETE FROM Chapter" & vbCrLf & " WHERE (idChapter = @idChapter ) "
+            ' Column 0 is bound to idChapter in the designer.
+            Dim rows As Integer
+            For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                ' The command is reused, so old parameters must be cleared or @idChapter would be added
+                ' twice.
+                command.Parameters.Clear()
+                command.Parameters.AddWithValue("@idChapter", row.Cells(0).Value)
+                rows += command.ExecuteNonQuery
+            Next
+            If rows > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            End If
+        Finally
+            connection.Close()
+        End Try
         ' ClearBeforeFill is True, so refilling replaces the grid rows instead of appending.
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)
     End Sub
@@ -48,18 +57,23 @@ Public Class Chapter
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        Me.ChapterBindingSource.EndEdit()
+        Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
         connection.Open()
-        command.Connection = connection
-        command.CommandText = "INSERT INTO Chapter (idChapter,nameChapter)" & vbCrLf & " VALUES(@idChapter,@nameChapter)"
-        command.Parameters.Clear()
-        ' The code goes as text, and the server converts it to the column type.
-        command.Parameters.AddWithValue("@idChapter", Me.txtCode.Text)
-        command.Parameters.AddWithValue("@nameChapter", Me.nameChapterTextBox.Text)
-        Dim r As Integer = command.ExecuteNonQuery
-        If r > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
-        connection.Close()
+        Try
+            command.Connection = connection
+            command.CommandText = "INSERT INTO Chapter (idChapter,nameChapter)" & vbCrLf & " VALUES(@idChapter,@nameChapter)"
+            command.Parameters.Clear()
+            ' The code goes as text, and the server converts it to the column type.
+            command.Parameters.AddWithValue("@idChapter", Me.txtCode.Text)
+            command.Parameters.AddWithValue("@nameChapter", Me.nameChapterTextBox.Text)
+            Dim r As Integer = command.ExecuteNonQuery
+            If r > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
+        Finally
+            connection.Close()
+        End Try
         ' Only the name box is cleared, and the code stays for the next entry.
         Me.nameChapterTextBox.Text = ""
         Me.ChapterTableAdapter.Fill(Me.Database1DataSet.Chapter)

@@ -210,7 +210,7 @@ Partial Public Class Database1DataSet
             Dim rowPersonalRow As PersonalRow = CType(Me.NewRow,PersonalRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, name}
             If (Not (parentNetworkPowerRowByFK_Personal_NetworkPower) Is Nothing) Then
-                columnValuesArray(1) = parentNetworkPowerRowByFK_Personal_NetworkPower(0)
+                columnValuesArray(1) = parentNetworkPowerRowByFK_Personal_NetworkPower(1)
             End If
             If (Not (parentTypeUserRowByFK_Personal_TypeUser) Is Nothing) Then
                 columnValuesArray(2) = parentTypeUserRowByFK_Personal_TypeUser(0)

@@ -353,7 +353,7 @@ Partial Public Class Database1DataSet
         MyBase.Tables.Add(Me.tableChapter)
         Me.relationFK_Case_Room = New Global.System.Data.DataRelation("FK_Case_Room", New Global.System.Data.DataColumn() {Me.tableRoom.idRoomColumn}, New Global.System.Data.DataColumn() {Me.tableCase.idRoomColumn}, false)
         Me.Relations.Add(Me.relationFK_Case_Room)
-        Me.relationFK_Personal_NetworkPower = New Global.System.Data.DataRelation("FK_Personal_NetworkPower", New Global.System.Data.DataColumn() {Me.tableNetworkPower.idNetworkPowerColumn}, New Global.System.Data.DataColumn() {Me.tablePersonal.idChapterColumn}, false)
+        Me.relationFK_Personal_NetworkPower = New Global.System.Data.DataRelation("FK_Personal_NetworkPower", New Global.System.Data.DataColumn() {Me.tableNetworkPower.idChapterColumn}, New Global.System.Data.DataColumn() {Me.tablePersonal.idChapterColumn}, false)
         Me.Relations.Add(Me.relationFK_Personal_NetworkPower)
         Me.relationFK_Personal_TypeUser = New Global.System.Data.DataRelation("FK_Personal_TypeUser", New Global.System.Data.DataColumn() {Me.tableTypeUser.idTypeUserColumn}, New Global.System.Data.DataColumn() {Me.tablePersonal.idTypeUserColumn}, false)
         Me.Relations.Add(Me.relationFK_Personal_TypeUser)

@@ -25,21 +25,27 @@ Public Class Network
         Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
 
         Dim cmd As New SqlCommand
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.NetworkPowerBindingSource.EndEdit()
+        Me.NetworkPowerTableAdapter.Update(Database1DataSet.NetworkPower)
         con.Open()
-        cmd.Connection = con
-        cmd.CommandText = ("INSERT INTO NetworkPower" & vbCrLf & " (idChapter, codeamval, Noserial, model, typeDastgah)" & vbCrLf & " VALUES(@idChapter,@codeamval,@Noserial,@model,@typeDastgah)")
-        ' SelectedValue is the branch's idChapter; with no branch selected it is Nothing and
-        ' ToString throws.
-        cmd.Parameters.AddWithValue("@idChapter", cmbChapter.SelectedValue.ToString())
-        cmd.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
-        cmd.Parameters.AddWithValue("@Noserial", noserialTextBox.Text)
-        cmd.Parameters.AddWithValue("@model", modelTextBox.Text)
-        cmd.Parameters.AddWithValue("@typeDastgah", typeDastgahTextBox.Text)
-        Dim result As Integer = cmd.ExecuteNonQuery()
-        If result > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
-        con.Close()
+        Try
+            cmd.Connection = con
+            cmd.CommandText = ("INSERT INTO NetworkPower" & vbCrLf & " (idChapter, codeamval, Noserial, model, typeDastgah)" & vbCrLf & " VALUES(@idChapter,@codeamval,@Noserial,@model,@typeDastgah)")
+            ' SelectedValue is the branch's idChapter; with no branch selected it is Nothing, and the
+            ' row is stored with no branch.
+            cmd.Parameters.AddWithValue("@idChapter", If(cmbChapter.SelectedValue, DBNull.Value))
+            cmd.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
+            cmd.Parameters.AddWithValue("@Noserial", noserialTextBox.Text)
+            cmd.Parameters.AddWithValue("@model", modelTextBox.Text)
+            cmd.Parameters.AddWithValue("@typeDastgah", typeDastgahTextBox.Text)
+            Dim result As Integer = cmd.ExecuteNonQuery()
+            If result > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
+        Finally
+            con.Close()
+        End Try
         codeamvalTextBox.Text = ""
         noserialTextBox.Text = ""
         modelTextBox.Text = ""
@@ -54,17 +60,26 @@ Public Class Network
         Else
             Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlCommand
+            Me.NetworkPowerBindingSource.EndEdit()
+            Me.NetworkPowerTableAdapter.Update(Database1DataSet.NetworkPower)
             con.Open()
-            cmd.Connection = con
-            cmd.CommandText = ("DELETE FROM NetworkPower" & vbCrLf & " WHERE (idNetworkPower=@idNetworkPower ) ")
-            ' Cells(0) must stay the idNetworkPower column, first in the grid; the deleted row is
-            ' the selected row, read from that cell.
-            cmd.Parameters.AddWithValue("@idNetworkPower", dataGridView1.SelectedRows(0).Cells(0).Value)
-            Dim result As Integer = cmd.ExecuteNonQuery()
-            If result > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت حذف شد")
-            End If
-            con.Close()
+            Try
+                cmd.Connection = con
+                cmd.CommandText = ("DELETE FROM NetworkPower" & vbCrLf & " WHERE (idNetworkPower=@idNetworkPower ) ")
+                ' Cells(0) must stay the idNetworkPower column, first in the grid; the deleted rows are
+                ' the selected rows, each read from that cell.
+                Dim result As Integer
+                For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@idNetworkPower", row.Cells(0).Value)
+                    result += cmd.ExecuteNonQuery()
+                Next
+                If result > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت حذف شد")
+                End If
+            Finally
+                con.Close()
+            End Try
 
             ' Refill because the delete bypassed the dataset; ClearBeforeFill makes this replace
             ' the grid's rows.

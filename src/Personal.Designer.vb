@@ -234,7 +234,7 @@ Partial Class Personal
         '
         'sqlSelectCommand1
         '
-        Me.sqlSelectCommand1.CommandText = "SELECT     COUNT(idPersonal) + 1 AS name" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM         Personal"
+        Me.sqlSelectCommand1.CommandText = "SELECT     COALESCE(MAX(idPersonal), 0) + 1 AS name" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM         Personal"
         Me.sqlSelectCommand1.Connection = Me.sqlConnection1
         '
         'sqlConnection1

@@ -3,8 +3,8 @@ Imports System.Data.SqlClient
 Public Class Personal
 
     Private Sub Personal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' COUNT(idPersonal) + 1 is the next personnel number shown in IdPersonalTextBox, e.g. 5
-        ' employees show 6. Clear first, or Fill appends a row and the box keeps the stale first
+        ' The highest idPersonal + 1 is the next personnel number shown in IdPersonalTextBox, e.g. 6
+        ' when the highest is 5. Clear first, or Fill appends a row and the box keeps the stale first
         ' one.
         DsPersonal1.Clear()
         sdaPersonal.Fill(DsPersonal1)
@@ -22,19 +22,25 @@ Public Class Personal
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.PersonalBindingSource.EndEdit()
+        Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
         sql.Open()
-        cmd.Connection = sql
-        cmd.CommandText = "INSERT INTO Personal (idChapter, idTypeUser, name)" & vbCrLf & " VALUES (@idChapter,@idTypeUser,@name)"
-        ' Both combo lists need a selection. An empty list leaves SelectedValue Nothing, and
-        ' ToString throws.
-        cmd.Parameters.AddWithValue("@idChapter", cmbChapter.SelectedValue.ToString)
-        cmd.Parameters.AddWithValue("@idTypeUser", cmbtype.SelectedValue.ToString)
-        cmd.Parameters.AddWithValue("@name", nameTextBox.Text)
-        Dim rowsAffected As Integer = cmd.ExecuteNonQuery
-        If rowsAffected > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
-        sql.Close()
+        Try
+            cmd.Connection = sql
+            cmd.CommandText = "INSERT INTO Personal (idChapter, idTypeUser, name)" & vbCrLf & " VALUES (@idChapter,@idTypeUser,@name)"
+            ' An empty combo list leaves SelectedValue Nothing, and the person is stored without
+            ' that branch or user type.
+            cmd.Parameters.AddWithValue("@idChapter", If(cmbChapter.SelectedValue, DBNull.Value))
+            cmd.Parameters.AddWithValue("@idTypeUser", If(cmbtype.SelectedValue, DBNull.Value))
+            cmd.Parameters.AddWithValue("@name", nameTextBox.Text)
+            Dim rowsAffected As Integer = cmd.ExecuteNonQuery
+            If rowsAffected > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
+        Finally
+            sql.Close()
+        End Try
         Me.nameTextBox.Text = ""
         ' Reload so the grid and the next number include the new row.
         Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
@@ -55,17 +61,26 @@ Public Class Personal
         End If
         Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
+        Me.PersonalBindingSource.EndEdit()
+        Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
         sql.Open()
-        cmd.Connection = sql
-        cmd.CommandText = "DELETE FROM Personal" & vbCrLf & " WHERE (idPersonal=@idPersonal ) "
-        ' Cells(0) is the idPersonal column, so reordering grid columns changes which value gets
-        ' deleted.
-        cmd.Parameters.AddWithValue("@idPersonal", dataGridView1.SelectedRows(0).Cells(0).Value)
-        Dim rowsAffected As Integer = cmd.ExecuteNonQuery
-        If rowsAffected > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت حذف شد")
-        End If
-        sql.Close()
+        Try
+            cmd.Connection = sql
+            cmd.CommandText = "DELETE FROM Personal" & vbCrLf & " WHERE (idPersonal=@idPersonal ) "
+            ' Cells(0) is the idPersonal column, so reordering grid columns changes which value gets
+            ' deleted.
+            Dim rowsAffected As Integer
+            For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                cmd.Parameters.Clear()
+                cmd.Parameters.AddWithValue("@idPersonal", row.Cells(0).Value)
+                rowsAffected += cmd.ExecuteNonQuery
+            Next
+            If rowsAffected > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت حذف شد")
+            End If
+        Finally
+            sql.Close()
+        End Try
         Me.PersonalTableAdapter.Fill(Me.Database1DataSet.Personal)
         DsPersonal1.Clear()
         sdaPersonal.Fill(DsPersonal1)

@@ -24,5 +24,6 @@ Public Class ReportChapter
         Dim rance As New ReportChapter2
 
         rance.ShowDialog()
+        rance.Dispose()
     End Sub
 End Class

@@ -5,26 +5,32 @@ Public Class Room
         Dim Conn As New SqlConnection _
         (My.Settings.Database1ConnectionString)
         Dim com As New SqlCommand
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.RoomBindingSource.EndEdit()
+        Me.RoomTableAdapter.Update(Me.Database1DataSet.Room)
 
         Conn.Open()
-        com.Connection = Conn
-        com.CommandText = "INSERT INTO Room (idChapter, name)" + _
-        vbCrLf + " VALUES(@idChapter, @name)"
-        ' SelectedValue is idChapter through ValueMember; with no branch selected it is Nothing
-        ' and ToString throws.
-        com.Parameters.AddWithValue("@idChapter", cmbChapter.SelectedValue.ToString)
-        com.Parameters.AddWithValue("@name", nameTextBox.Text)
+        Try
+            com.Connection = Conn
+            com.CommandText = "INSERT INTO Room (idChapter, name)" + _
+            vbCrLf + " VALUES(@idChapter, @name)"
+            ' SelectedValue is idChapter through ValueMember; with no branch selected it is Nothing
+            ' and the room is stored with no branch.
+            com.Parameters.AddWithValue("@idChapter", If(cmbChapter.SelectedValue, DBNull.Value))
+            com.Parameters.AddWithValue("@name", nameTextBox.Text)
 
-        Dim result As Integer = com.ExecuteNonQuery()
+            Dim result As Integer = com.ExecuteNonQuery()
 
-        If result > 0 Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
+            If result > 0 Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
         nameTextBox.Text = ""
         ' The grid reloads so the new row shows with its generated idRoom; ClearBeforeFill
-        ' replaces the rows, and unsaved grid edits are dropped.
+        ' replaces the rows, whose edits were written above.
         Me.RoomTableAdapter.Fill(Me.Database1DataSet.Room)
 
     End Sub
@@ -54,22 +60,31 @@ Public Class Room
             Dim Conn As New SqlConnection _
            (My.Settings.Database1ConnectionString)
             Dim com As New SqlCommand
+            Me.RoomBindingSource.EndEdit()
+            Me.RoomTableAdapter.Update(Me.Database1DataSet.Room)
 
             Conn.Open()
-            com.Connection = Conn
-            com.CommandText = "DELETE FROM Room" & _
-            vbCrLf & " WHERE (idRoom=@idRoom ) "
-            ' The id comes from the first grid cell, the read-only idRoom column, so reordering
-            ' the grid columns changes which row gets deleted.
-            com.Parameters.AddWithValue("@idRoom", dataGridView1.SelectedRows(0).Cells(0).Value)
+            Try
+                com.Connection = Conn
+                com.CommandText = "DELETE FROM Room" & _
+                vbCrLf & " WHERE (idRoom=@idRoom ) "
+                ' The id comes from the first grid cell, the read-only idRoom column, so reordering
+                ' the grid columns changes which row gets deleted.
+                Dim result As Integer
+                For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                    com.Parameters.Clear()
+                    com.Parameters.AddWithValue("@idRoom", row.Cells(0).Value)
 
-            Dim result As Integer = com.ExecuteNonQuery()
+                    result += com.ExecuteNonQuery()
+                Next
 
-            If result > 0 Then
-                MessageBox.Show("اطلاعات با موفقیت حذف شد")
-            End If
+                If result > 0 Then
+                    MessageBox.Show("اطلاعات با موفقیت حذف شد")
+                End If
 
-            Conn.Close()
+            Finally
+                Conn.Close()
+            End Try
             Me.RoomTableAdapter.Fill(Me.Database1DataSet.Room)
 
 

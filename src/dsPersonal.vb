@@ -3,7 +3,7 @@ Option Explicit On
 
 '''<summary>
 '''Typed DataSet of the Personal form: its one table "Table" holds the next personnel number
-'''in the column "name", filled by sdaPersonal with COUNT(idPersonal) + 1.
+'''in the column "name", filled by sdaPersonal with the highest idPersonal + 1.
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _

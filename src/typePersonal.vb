@@ -8,17 +8,23 @@ Public Class typePersonal
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlClient.SqlCommand
+        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
+        Me.TypeUserBindingSource.EndEdit()
+        Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
         cnn.Open()
-        cmd.Connection = cnn
-        cmd.CommandText = "INSERT INTO TypeUser (Comment)" + _
-        String.Concat(ControlChars.CrLf, " VALUES(@Comment)")
-        cmd.Parameters.AddWithValue("@Comment", commentTextBox.Text)
-        Dim B As Integer = cmd.ExecuteNonQuery()
-        ' B is the number of rows affected.
-        If (B > 0) Then
-            MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
-        End If
-        cnn.Close()
+        Try
+            cmd.Connection = cnn
+            cmd.CommandText = "INSERT INTO TypeUser (Comment)" + _
+            String.Concat(ControlChars.CrLf, " VALUES(@Comment)")
+            cmd.Parameters.AddWithValue("@Comment", commentTextBox.Text)
+            Dim B As Integer = cmd.ExecuteNonQuery()
+            ' B is the number of rows affected.
+            If (B > 0) Then
+                MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
+            End If
+        Finally
+            cnn.Close()
+        End Try
         commentTextBox.Text = ""
         ' The insert leaves idTypeUser to the database, so the table is refilled to show the new
         ' row with its id. ClearBeforeFill keeps rows from doubling.
@@ -42,18 +48,27 @@ Public Class typePersonal
         Else
             Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlClient.SqlCommand
+            Me.TypeUserBindingSource.EndEdit()
+            Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
             cnn.Open()
-            cmd.Connection = cnn
-            cmd.CommandText = "DELETE FROM TypeUser" + _
-            String.Concat(ControlChars.CrLf, " WHERE (idTypeUser=@idTypeUser ) ")
-            ' Cells(0) is the idTypeUser column, the first one in the grid. A new, unsaved row has
-            ' no id, so DBNull is sent; a NULL comparison matches nothing and no row is deleted.
-            cmd.Parameters.AddWithValue("@idTypeUser", If(dataGridView1.SelectedRows(0).Cells(0).Value, DBNull.Value))
-            Dim B As Integer = cmd.ExecuteNonQuery()
-            If (B > 0) Then
-                MessageBox.Show("اطلاعات با موفقیت حذف شد")
-            End If
-            cnn.Close()
+            Try
+                cmd.Connection = cnn
+                cmd.CommandText = "DELETE FROM TypeUser" + _
+                String.Concat(ControlChars.CrLf, " WHERE (idTypeUser=@idTypeUser ) ")
+                ' Cells(0) is the idTypeUser column, the first one in the grid. A new, unsaved row has
+                ' no id, so DBNull is sent; a NULL comparison matches nothing and no row is deleted.
+                Dim B As Integer
+                For Each row As DataGridViewRow In dataGridView1.SelectedRows
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@idTypeUser", If(row.Cells(0).Value, DBNull.Value))
+                    B += cmd.ExecuteNonQuery()
+                Next
+                If (B > 0) Then
+                    MessageBox.Show("اطلاعات با موفقیت حذف شد")
+                End If
+            Finally
+                cnn.Close()
+            End Try
             Me.TypeUserTableAdapter.Fill(Me.Database1DataSet.TypeUser)
         End If
     End Sub

@@ -76,4 +76,18 @@ Public Class DataLayerTests
         Assert.Equal("APC", stored.Rows(0)("model"))
         Assert.Equal(stored.Rows(1)("idNetworkPower"), added.idNetworkPower)
     End Sub
+
+    <Fact>
+    Public Sub NetworkPowerRowGivesThePersonnelOfItsBranch()
+        ' The device's branch code differs from its own id, and رضا's branch code equals that id.
+        Dim id = CInt(db.Sql("INSERT INTO NetworkPower (codeamval) VALUES (@p0); SELECT SCOPE_IDENTITY()", "N-1").Rows(0)(0))
+        db.Sql("UPDATE NetworkPower SET idChapter = @p0", id + 1)
+        db.Sql("INSERT INTO Personal (idChapter, name) VALUES (@p0, @p1)", id + 1, "علی")
+        db.Sql("INSERT INTO Personal (idChapter, name) VALUES (@p0, @p1)", id, "رضا")
+        Dim data As New BimeVB.Database1DataSet()
+        Call New NetworkPowerTableAdapter().Fill(data.NetworkPower)
+        Call New PersonalTableAdapter().Fill(data.Personal)
+        Assert.Equal({"علی"}, data.NetworkPower(0).GetPersonalRows().Select(Function(r) r.name))
+        Assert.Equal("N-1", data.Personal(0).NetworkPowerRow.codeamval)
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The data-entry and personnel forms as Form1 opens them: save from the fields, edit in the
-''' grid, delete the selected row, and delete with no row selected.
+''' grid, delete the selected rows, and delete with no row selected.
 ''' </summary>
 <Collection("stand-in")>
 Public Class FormTests
@@ -21,15 +21,16 @@ Public Class FormTests
     End Function
 
     ''' <summary>
-    ''' With two rows in the grid: deletes the second, selected by its row header while the first
-    ''' stays current; edits a cell of the one left as a user does and writes it back; then tries
-    ''' a delete with no row selected.
+    ''' With two rows in the grid: edits a cell of the first as a user does, then deletes the
+    ''' second, selected by its row header while the first stays current, and the edit is kept;
+    ''' edits the one left and writes it back; then tries a delete with no row selected.
     ''' </summary>
     Private Sub DeleteAndEdit(form As Form, table As String, column As String, value As String)
         Dim grid = Find(Of DataGridView)(form, "dataGridView1")
         Dim key = grid.Columns(0).DataPropertyName
         Dim edited = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column).Index
         Assert.Equal(2, Rows(grid).Count)
+        Type(grid, grid.Rows(0).Cells(edited), value & " 1")
         grid.CurrentCell = grid.Rows(0).Cells(edited)
         Dim kept = grid.Rows(0).Cells(0).Value
         Dim gone = grid.Rows(1).Cells(0).Value
@@ -39,6 +40,7 @@ Public Class FormTests
         Assert.Equal(0, Count(table, key, gone))
         Assert.Equal(1, Count(table, key, kept))
         Assert.Equal(1, Rows(grid).Count)
+        Assert.Equal(1, Count(table, column, value & " 1"))
 
         Type(grid, grid.Rows(0).Cells(edited), value)
         Assert.Empty(Click(form, "btnEdit"))
@@ -52,12 +54,16 @@ Public Class FormTests
 
     <Fact>
     Public Sub ChapterSavesEditsAndDeletesBranches()
-        db.Sql("DELETE FROM Chapter WHERE idChapter = @p0", 9)
+        db.Sql("DELETE FROM Chapter")
         Using form = Open(Of BimeVB.Chapter)()
             Find(Of TextBox)(form, "txtCode").Text = "12"
             Find(Of TextBox)(form, "nameChapterTextBox").Text = "شعبه جنوب"
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Assert.Equal(1, Count("Chapter", "nameChapter", "شعبه جنوب"))
+            ' The code box keeps 12, so a second click repeats the code; the next save still works.
+            Assert.Throws(Of SqlClient.SqlException)(Sub() Click(form, "btnsave"))
+            Find(Of TextBox)(form, "txtCode").Text = "13"
+            Assert.Equal({Saved}, Click(form, "btnsave"))
             DeleteAndEdit(form, "Chapter", "nameChapter", "شعبه غرب")
         End Using
     End Sub
@@ -66,6 +72,8 @@ Public Class FormTests
     Public Sub BelongingSavesEditsAndDeletesPrintersAndScanners()
         db.Sql("INSERT INTO Belonging (idChapter, codeamval) VALUES (@p0, @p1)", 7, "B-1")
         Using form = Open(Of BimeVB.Belonging)()
+            Dim grid = Find(Of DataGridView)(form, "dataGridView1")
+            Type(grid, grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "model").Index), "DeskJet")
             Find(Of ComboBox)(form, "cmbtype").SelectedIndex = 1
             Find(Of TextBox)(form, "codeamvalTextBox").Text = "B-2"
             Find(Of TextBox)(form, "modelTextBox").Text = "ScanJet"
@@ -74,6 +82,7 @@ Public Class FormTests
             Assert.Equal({Saved}, Click(form, "btnsave"))
             Dim row = db.Sql("SELECT idChapter, type, model, mark, NoSeriyal FROM Belonging WHERE codeamval = @p0", "B-2").Rows(0)
             Assert.Equal({"7", "اسکنر", "ScanJet", "HP", "S-55"}, row.ItemArray.Select(Function(v) v.ToString()))
+            Assert.Equal(1, Count("Belonging", "model", "DeskJet"))
             DeleteAndEdit(form, "Belonging", "model", "LaserJet")
         End Using
     End Sub
@@ -136,18 +145,53 @@ Public Class FormTests
     <Fact>
     Public Sub PersonalSavesEditsAndDeletesPersonnelAndShowsTheNextNumber()
         db.Sql("INSERT INTO TypeUser (Comment) VALUES (@p0)", "اپراتور")
+        db.Sql("INSERT INTO Personal (idChapter, name) VALUES (@p0, @p1)", 7, "حسن")
         db.Sql("INSERT INTO Personal (idChapter, name) VALUES (@p0, @p1)", 7, "علی")
+        db.Sql("DELETE FROM Personal WHERE name = @p0", "حسن")
         Dim type = db.Sql("SELECT idTypeUser FROM TypeUser").Rows(0)(0)
         Using form = Open(Of BimeVB.Personal)()
             Dim number = Find(Of TextBox)(form, "IdPersonalTextBox")
-            Assert.Equal("2", number.Text)
+            Dim shown = number.Text
             Find(Of TextBox)(form, "nameTextBox").Text = "مریم"
             Assert.Equal({Saved}, Click(form, "btnsave"))
-            Dim row = db.Sql("SELECT idChapter, idTypeUser FROM Personal WHERE name = @p0", "مریم").Rows(0)
-            Assert.Equal({"7", type.ToString()}, row.ItemArray.Select(Function(v) v.ToString()))
-            Assert.Equal("3", number.Text)
+            Dim row = db.Sql("SELECT idChapter, idTypeUser, idPersonal FROM Personal WHERE name = @p0", "مریم").Rows(0)
+            Assert.Equal({"7", type.ToString(), shown}, row.ItemArray.Select(Function(v) v.ToString()))
+            Assert.Equal(CStr(CInt(shown) + 1), number.Text)
             DeleteAndEdit(form, "Personal", "name", "رضا")
-            Assert.Equal("2", number.Text)
+            Assert.Equal(shown, number.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesEverySelectedRow()
+        For Each name In {"الف", "ب", "ج"}
+            db.Sql("INSERT INTO Room (idChapter, name) VALUES (@p0, @p1)", 7, name)
+            db.Sql("INSERT INTO Personal (idChapter, name) VALUES (@p0, @p1)", 7, name)
+        Next
+        For Each show In New Func(Of Form)() {AddressOf Open(Of BimeVB.Room), AddressOf Open(Of BimeVB.Personal)}
+            Using form = show()
+                Dim grid = Find(Of DataGridView)(form, "dataGridView1")
+                grid.CurrentCell = grid.Rows(1).Cells(0)
+                grid.ClearSelection()
+                grid.Rows(0).Selected = True
+                grid.Rows(2).Selected = True
+                Assert.Equal({Deleted}, Click(form, "btnDelete"))
+                Assert.Equal(1, Rows(grid).Count)
+            End Using
+        Next
+        Assert.Equal({"ب", "ب"}, {"Room", "Personal"}.Select(Function(table) db.Sql("SELECT name FROM " & table).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub FormsSaveWhenNoBranchCanBeChosen()
+        db.Clear()
+        For Each show In New Func(Of Form)() {AddressOf Open(Of BimeVB.Room), AddressOf Open(Of BimeVB.Network), AddressOf Open(Of BimeVB.Personal)}
+            Using form = show()
+                Assert.Equal({Saved}, Click(form, "btnsave"))
+            End Using
+        Next
+        For Each table In {"Room", "NetworkPower", "Personal"}
+            Assert.Equal(1L, db.Sql("SELECT COUNT(*) FROM " & table & " WHERE idChapter IS NULL").Rows(0)(0))
+        Next
     End Sub
 End Class
