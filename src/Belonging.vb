@@ -12,9 +12,8 @@ Public Class Belonging
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.BelongingBindingSource.EndEdit()
-        Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         conn.Open()
         Try
             comand.Connection = conn
@@ -65,8 +64,7 @@ Public Class Belonging
         End If
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim comand As New SqlClient.SqlCommand
-        Me.BelongingBindingSource.EndEdit()
-        Me.BelongingTableAdapter.Update(Me.Database1DataSet.Belonging)
+        btnEdit_Click(sender, e)
         conn.Open()
         Try
             comand.Connection = conn

@@ -18,9 +18,8 @@ Public Class Case2
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim command As New SqlClient.SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.CaseBindingSource.EndEdit()
-        Me.CaseTableAdapter.Update(Me.Database1DataSet._Case)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         conn.Open()
         Try
             command.Connection = conn
@@ -112,8 +111,7 @@ Public Class Case2
         Else
             Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim command As New SqlClient.SqlCommand
-            Me.CaseBindingSource.EndEdit()
-            Me.CaseTableAdapter.Update(Me.Database1DataSet._Case)
+            btnEdit_Click(sender, e)
             conn.Open()
             Try
                 command.Connection = conn

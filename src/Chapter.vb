@@ -26,9 +26,8 @@ Public Class Chapter
             Exit Sub
 
         End If
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.ChapterBindingSource.EndEdit()
-        Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         connection.Open()
         Try
             command.Connection = connection
@@ -57,8 +56,7 @@ Public Class Chapter
     End Sub
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
-        Me.ChapterBindingSource.EndEdit()
-        Me.ChapterTableAdapter.Update(Me.Database1DataSet.Chapter)
+        btnEdit_Click(sender, e)
         connection.Open()
         Try
             command.Connection = connection

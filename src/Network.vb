@@ -25,9 +25,8 @@ Public Class Network
         Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
 
         Dim cmd As New SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.NetworkPowerBindingSource.EndEdit()
-        Me.NetworkPowerTableAdapter.Update(Database1DataSet.NetworkPower)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         con.Open()
         Try
             cmd.Connection = con
@@ -60,8 +59,7 @@ Public Class Network
         Else
             Dim con As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlCommand
-            Me.NetworkPowerBindingSource.EndEdit()
-            Me.NetworkPowerTableAdapter.Update(Database1DataSet.NetworkPower)
+            btnEdit_Click(sender, e)
             con.Open()
             Try
                 cmd.Connection = con

@@ -22,9 +22,8 @@ Public Class Personal
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.PersonalBindingSource.EndEdit()
-        Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         sql.Open()
         Try
             cmd.Connection = sql
@@ -61,8 +60,7 @@ Public Class Personal
         End If
         Dim sql As New SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlCommand
-        Me.PersonalBindingSource.EndEdit()
-        Me.PersonalTableAdapter.Update(Me.Database1DataSet.Personal)
+        btnEdit_Click(sender, e)
         sql.Open()
         Try
             cmd.Connection = sql

@@ -5,9 +5,8 @@ Public Class Room
         Dim Conn As New SqlConnection _
         (My.Settings.Database1ConnectionString)
         Dim com As New SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.RoomBindingSource.EndEdit()
-        Me.RoomTableAdapter.Update(Me.Database1DataSet.Room)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
 
         Conn.Open()
         Try
@@ -60,8 +59,7 @@ Public Class Room
             Dim Conn As New SqlConnection _
            (My.Settings.Database1ConnectionString)
             Dim com As New SqlCommand
-            Me.RoomBindingSource.EndEdit()
-            Me.RoomTableAdapter.Update(Me.Database1DataSet.Room)
+            btnEdit_Click(sender, e)
 
             Conn.Open()
             Try

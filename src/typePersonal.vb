@@ -8,9 +8,8 @@ Public Class typePersonal
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         Dim cmd As New SqlClient.SqlCommand
-        ' Grid edits not yet written with the edit button go first, or the refill would drop them.
-        Me.TypeUserBindingSource.EndEdit()
-        Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
+        ' The edit button's write of pending grid edits goes first, or the refill would drop them.
+        btnEdit_Click(sender, e)
         cnn.Open()
         Try
             cmd.Connection = cnn
@@ -48,8 +47,7 @@ Public Class typePersonal
         Else
             Dim cnn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
             Dim cmd As New SqlClient.SqlCommand
-            Me.TypeUserBindingSource.EndEdit()
-            Me.TypeUserTableAdapter.Update(Me.Database1DataSet.TypeUser)
+            btnEdit_Click(sender, e)
             cnn.Open()
             Try
                 cmd.Connection = cnn
