@@ -11,27 +11,27 @@ Public Class Belonging
    
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
-        Dim comand As New SqlClient.SqlCommand
+        Dim command As New SqlClient.SqlCommand
         ' The edit button's write of pending grid edits goes first, or the refill would drop them.
         btnEdit_Click(sender, e)
         conn.Open()
         Try
-            comand.Connection = conn
+            command.Connection = conn
             'query insert
-            comand.CommandText = "INSERT INTO Belonging" & vbNewLine & _
+            command.CommandText = "INSERT INTO Belonging" & vbNewLine & _
                     " (idChapter, codeamval, type, model, mark, NoSeriyal)" & vbNewLine & _
                     " VALUES(@idChapter, @codeamval, @type, @model, @mark, @NoSeriyal)"
             ' SelectedValue is the branch's idChapter, set as ValueMember. With no branches loaded it
             ' is Nothing, and the row is stored with no branch.
-            comand.Parameters.AddWithValue("@idChapter", If(cmbShobe.SelectedValue, DBNull.Value))
-            comand.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
-            comand.Parameters.AddWithValue("@type", cmbtype.Text)
-            comand.Parameters.AddWithValue("@model", modelTextBox.Text)
-            comand.Parameters.AddWithValue("@mark", markTextBox.Text)
-            comand.Parameters.AddWithValue("@NoSeriyal", noSeriyalTextBox.Text)
-            Dim nn As Integer
-            nn = comand.ExecuteNonQuery()
-            If nn > 0 Then
+            command.Parameters.AddWithValue("@idChapter", If(cmbShobe.SelectedValue, DBNull.Value))
+            command.Parameters.AddWithValue("@codeamval", codeamvalTextBox.Text)
+            command.Parameters.AddWithValue("@type", cmbtype.Text)
+            command.Parameters.AddWithValue("@model", modelTextBox.Text)
+            command.Parameters.AddWithValue("@mark", markTextBox.Text)
+            command.Parameters.AddWithValue("@NoSeriyal", noSeriyalTextBox.Text)
+            Dim counter As Integer
+            counter = command.ExecuteNonQuery()
+            If counter > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
             End If
         Finally
@@ -63,22 +63,22 @@ Public Class Belonging
             Exit Sub
         End If
         Dim conn As New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
-        Dim comand As New SqlClient.SqlCommand
+        Dim command As New SqlClient.SqlCommand
         btnEdit_Click(sender, e)
         conn.Open()
         Try
-            comand.Connection = conn
-            comand.CommandText = "DELETE FROM Belonging" & vbNewLine & _
+            command.Connection = conn
+            command.CommandText = "DELETE FROM Belonging" & vbNewLine & _
                     " WHERE (idBelonging = @idBelonging ) "
             ' Cells(0) is the idBelonging column only because it is added first in the designer, so
             ' reordering the grid's columns changes which row is deleted.
-            Dim nn As Integer
+            Dim counter As Integer
             For Each row As DataGridViewRow In dataGridView1.SelectedRows
-                comand.Parameters.Clear()
-                comand.Parameters.AddWithValue("@idBelonging", row.Cells(0).Value)
-                nn += comand.ExecuteNonQuery()
+                command.Parameters.Clear()
+                command.Parameters.AddWithValue("@idBelonging", row.Cells(0).Value)
+                counter += command.ExecuteNonQuery()
             Next
-            If nn > 0 Then
+            If counter > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")
             End If
         Finally

@@ -6,17 +6,17 @@
 Public Class Form1
 
     Private Sub شعبهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles شعبهToolStripMenuItem.Click
-        Dim chapte As New Chapter
+        Dim page As New Chapter
         ' ShowDialog returns only after the dialog closes. A new instance is made on every click,
         ' so no values carry over from the last time it was opened.
-        chapte.ShowDialog()
-        chapte.Dispose()
+        page.ShowDialog()
+        page.Dispose()
     End Sub
 
     Private Sub متعلقاتToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles متعلقاتToolStripMenuItem.Click
-        Dim chapte As New Belonging
-        chapte.ShowDialog()
-        chapte.Dispose()
+        Dim page As New Belonging
+        page.ShowDialog()
+        page.Dispose()
     End Sub
 
     Private Sub ادارهمحلاستقرارسیستمToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ادارهمحلاستقرارسیستمToolStripMenuItem.Click

@@ -21,9 +21,9 @@ Public Class ReportChapter
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim rance As New ReportChapter2
+        Dim page As New ReportChapter2
 
-        rance.ShowDialog()
-        rance.Dispose()
+        page.ShowDialog()
+        page.Dispose()
     End Sub
 End Class

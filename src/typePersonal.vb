@@ -13,12 +13,12 @@ Public Class typePersonal
         cnn.Open()
         Try
             cmd.Connection = cnn
-            cmd.CommandText = "INSERT INTO TypeUser (Comment)" + _
-            String.Concat(ControlChars.CrLf, " VALUES(@Comment)")
+            cmd.CommandText = "INSERT INTO TypeUser (Comment)" & vbCrLf & _
+            " VALUES(@Comment)"
             cmd.Parameters.AddWithValue("@Comment", commentTextBox.Text)
-            Dim B As Integer = cmd.ExecuteNonQuery()
-            ' B is the number of rows affected.
-            If (B > 0) Then
+            Dim counter As Integer = cmd.ExecuteNonQuery()
+            ' counter is the number of rows affected.
+            If (counter > 0) Then
                 MessageBox.Show("اطلاعات با موفقیت به ثبت رسید")
             End If
         Finally
@@ -51,17 +51,17 @@ Public Class typePersonal
             cnn.Open()
             Try
                 cmd.Connection = cnn
-                cmd.CommandText = "DELETE FROM TypeUser" + _
-                String.Concat(ControlChars.CrLf, " WHERE (idTypeUser=@idTypeUser ) ")
+                cmd.CommandText = "DELETE FROM TypeUser" & vbCrLf & _
+                " WHERE (idTypeUser=@idTypeUser ) "
                 ' Cells(0) is the idTypeUser column, the first one in the grid. A new, unsaved row has
                 ' no id, so DBNull is sent; a NULL comparison matches nothing and no row is deleted.
-                Dim B As Integer
+                Dim counter As Integer
                 For Each row As DataGridViewRow In dataGridView1.SelectedRows
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@idTypeUser", If(row.Cells(0).Value, DBNull.Value))
-                    B += cmd.ExecuteNonQuery()
+                    counter += cmd.ExecuteNonQuery()
                 Next
-                If (B > 0) Then
+                If (counter > 0) Then
                     MessageBox.Show("اطلاعات با موفقیت حذف شد")
                 End If
             Finally
